@@ -1377,7 +1377,7 @@ Partial Class FrmTeclanteFlotante
         Me.Name = "FrmTeclanteFlotante"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Teclado en Pantalla"
         Me.PanelNum.ResumeLayout(False)
         Me.ContextMenuPrincipal.ResumeLayout(False)

@@ -1,0 +1,20 @@
+Namespace My
+
+    ' Arranque del programa: el marco de aplicación crea FrmTeclanteFlotante como formulario
+    ' principal y le deja los argumentos en My.Application.CommandLineArgs.
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.SelraRo.FrmTeclanteFlotante
+        End Sub
+    End Class
+End Namespace
