@@ -81,6 +81,8 @@ Module Ayudas
             close(destino)
             close(stderr)
         End Try
-        Return IO.File.ReadAllLines(archivo)
+        Dim lineas = IO.File.ReadAllLines(archivo)
+        IO.File.Delete(archivo)
+        Return lineas
     End Function
 End Module
