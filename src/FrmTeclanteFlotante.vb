@@ -289,6 +289,9 @@ Public Class FrmTeclanteFlotante
         ' 4. CARACTERES DE TEXTO NORMALES (Origen de la letra o símbolo)
         Dim charToSend As String = textoBoton
         If "+^%~(){}[]".Contains(textoBoton) Then charToSend = $"{{{textoBoton}}}"
+        ' Bloq Mayús real ya está activo ({CAPSLOCK}) y da la mayúscula; SendKeys enviaría una
+        ' mayúscula con Shift, que la invierte.
+        If estadoBloqMayus Then charToSend = charToSend.ToLower()
 
         InyectarTeclaOComando(charToSend)
 

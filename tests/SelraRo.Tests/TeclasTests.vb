@@ -41,7 +41,8 @@ Public Class TeclasTests
             Pulsar(t.BtnBloqMayus)
             Assert.Equal(Activo, t.BtnBloqMayus.BackColor)
             Assert.Equal("° 1 2 3 4 5 6 7 8 9 0 ' ¡", Etiquetas(FilaSuperior(t)))
-            Assert.Equal({Keys.A Or Keys.Shift, Keys.W Or Keys.Shift}, Escribir(t, t.BtnA, t.BtnW))
+            ' El Bloq Mayús real pone la mayúscula: la letra va sin Shift.
+            Assert.Equal({Keys.A, Keys.W}, Escribir(t, t.BtnA, t.BtnW))
             Assert.Equal("A", t.BtnA.Text)
 
             Pulsar(t.BtnBloqMayus)
