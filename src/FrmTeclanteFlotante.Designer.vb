@@ -141,7 +141,7 @@ Partial Class FrmTeclanteFlotante
         'ContextMenuPrincipal
         '
         Me.ContextMenuPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModoCompleto, Me.ToolStripSeparator1, Me.NumPad, Me.ToolStripSeparator2})
-        Me.ContextMenuPrincipal.Name = "ContextMenuStrip1"
+        Me.ContextMenuPrincipal.Name = "ContextMenuPrincipal"
         Me.ContextMenuPrincipal.Size = New System.Drawing.Size(171, 60)
         '
         'ModoCompleto

@@ -385,8 +385,7 @@ Public Class FrmTeclanteFlotante
 
     Private Sub BtnFn_Click(sender As Object, e As EventArgs) Handles BtnFn.Click
         estadoFn = Not estadoFn
-        Dim colorActivo As Color = If(estadoFn, Color.FromArgb(0, 122, 204), Color.White)
-        btnFn.BackColor = colorActivo
+        btnFn.BackColor = If(estadoFn, Color.FromArgb(0, 122, 204), Color.White)
         ActualizarGraficosTeclado()
     End Sub
     Private Sub ProcesarAccionControlDirecto(tecla As Keys, nombreBoton As String)
